@@ -22,7 +22,8 @@ Public Class Form1
     Dim separa As Integer 'declarando a variavel que separa o que esta escrito
     'Method que le o valor escrito em reais e passa por extenso
     Sub Extenso()
-        numero = Trim(Me.tbValor.Text) 'VARIAVEL NUMERO RECEBE AQUI E PASSA OS DADOS PARA SEPARA FIM
+        ' The same whole amount that Button1_Click split into notes, read the same way.
+        numero = CStr(CInt(Val(Me.tbValor.Text))) 'VARIAVEL NUMERO RECEBE AQUI E PASSA OS DADOS PARA SEPARA FIM
         tamanho = Len(numero) 'VARIAVEL TAMANHO RECEBE O VALOR DA VARIAVEL NUMERO E CONTA O TAMNHO DELE
         ' These are fields and keep their values between clicks. Without this reset, a shorter
         ' number would keep the higher digits of the previous one.
@@ -111,10 +112,10 @@ Public Class Form1
                 texto = "QUINZE REAIS"
             End If
             If unidade = 6 Then
-                texto = "DESESSEIS REAIS"
+                texto = "DEZESSEIS REAIS"
             End If
             If unidade = 7 Then
-                texto = "DESESSETE REAIS"
+                texto = "DEZESSETE REAIS"
             End If
             If unidade = 8 Then
                 texto = "DEZOITO REAIS"
@@ -143,7 +144,7 @@ Public Class Form1
             texto = "CINQUENTA " & texto
         End If
         If dezena = 6 Then
-            texto = "SESENTA " & texto
+            texto = "SESSENTA " & texto
         End If
         If dezena = 7 Then
             texto = "SETENTA " & texto
@@ -163,7 +164,7 @@ Public Class Form1
                 texto = "CENTO E " & texto
             End If
         Else
-            If centena > 0 And dezena > 0 Then ' SE CENTENA FOR MAIOR QUE 0 E DEZENA FOR MAIOR DO QUE 0
+            If centena > 0 And (dezena > 0 Or unidade > 0) Then ' SE CENTENA FOR MAIOR QUE 0 E DEZENA OU UNIDADE FOR MAIOR DO QUE 0
                 texto = "E " & texto ' TEXTO RECEBE ESSE RESULTADO
             End If
             If centena = 2 Then
@@ -250,6 +251,11 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Val reads the leading numeric part of the text and returns 0 for empty text.
+        ' A negative amount, or one beyond what an Integer holds, can't be split into notes.
+        If Val(Me.tbValor.Text) < 0 Or Val(Me.tbValor.Text) > Integer.MaxValue Then
+            MessageBox.Show("VALOR INVALIDO")
+            Exit Sub
+        End If
         total = Val(Me.tbValor.Text)
         ' Dividing Integers with / gives a Double, and storing it in an Integer rounds to nearest
         ' (ties to even) instead of truncating. For 150 this gives 1.5 → 2, so the check below is
@@ -266,6 +272,11 @@ Public Class Form1
             nota100 = (nota100 - 1)
         End If
 
+        ' A remainder of 1 or 3 can't be paid by the smaller notes, so one note fewer is given and
+        ' they pay it together with that note's value. The same holds for every note size but 2.
+        If nota100 > 0 And (total - (nota100 * 100) = 1 Or total - (nota100 * 100) = 3) Then
+            nota100 = (nota100 - 1)
+        End If
         Me.tb100.Text = Str(nota100)
         total = total - (nota100 * 100)
 
@@ -274,6 +285,9 @@ Public Class Form1
             nota50 = 12
         End If
         If (nota50 * 50) > total Then
+            nota50 = (nota50 - 1)
+        End If
+        If nota50 > 0 And (total - (nota50 * 50) = 1 Or total - (nota50 * 50) = 3) Then
             nota50 = (nota50 - 1)
         End If
         Me.tb50.Text = Str(nota50)
@@ -286,6 +300,9 @@ Public Class Form1
         If (nota20 * 20) > total Then
             nota20 = (nota20 - 1)
         End If
+        If nota20 > 0 And (total - (nota20 * 20) = 1 Or total - (nota20 * 20) = 3) Then
+            nota20 = (nota20 - 1)
+        End If
         Me.tb20.Text = Str(nota20)
         total = total - (nota20 * 20)
 
@@ -296,11 +313,17 @@ Public Class Form1
         If (nota10 * 10) > total Then
             nota10 = (nota10 - 1)
         End If
+        If nota10 > 0 And (total - (nota10 * 10) = 1 Or total - (nota10 * 10) = 3) Then
+            nota10 = (nota10 - 1)
+        End If
         Me.tb10.Text = Str(nota10)
         total = total - (nota10 * 10)
 
         nota5 = (total / 5)
         If (nota5 * 5) > total Then
+            nota5 = (nota5 - 1)
+        End If
+        If nota5 > 0 And (total - (nota5 * 5) = 1 Or total - (nota5 * 5) = 3) Then
             nota5 = (nota5 - 1)
         End If
         Me.tb5.Text = Str(nota5)

@@ -42,7 +42,11 @@ Public Class Form1Tests
             End Sub
         Field(form, "tbValor").Text = valor
         timer.Start()
-        CType(form.Controls("Button1"), Button).PerformClick()
+        Try
+            CType(form.Controls("Button1"), Button).PerformClick()
+        Finally
+            timer.Stop()
+        End Try
         Return words
     End Function
 
@@ -107,6 +111,8 @@ Public Class Form1Tests
     <InlineData("2100", " 10", " 12", " 20", " 10", " 0", " 0")>
     <InlineData("150", " 1", " 1", " 0", " 0", " 0", " 0")>
     <InlineData("", " 0", " 0", " 0", " 0", " 0", " 0")>
+    <InlineData("41", " 0", " 0", " 1", " 1", " 1", " 3")>
+    <InlineData("101", " 0", " 1", " 2", " 0", " 1", " 3")>
     Public Sub SepararNotas_CapsAndStepsBackAfterRounding(valor As String, n100 As String, n50 As String, n20 As String, n10 As String, n5 As String, n2 As String)
         WithForm(
             Sub(form)
@@ -122,6 +128,8 @@ Public Class Form1Tests
     <InlineData("25", "VINTE  E CINCO REAIS")>
     <InlineData("100", "CEM REAIS")>
     <InlineData("150", "CENTO E CINQUENTA  REAIS")>
+    <InlineData("205", "DUZENTOS E CINCO REAIS")>
+    <InlineData("10,50", "DEZ REAIS")>
     <InlineData("2100", "DOIS MIL CEM REAIS")>
     <InlineData("1234", "UM MIL E DUZENTOS E TRINTA  E QUATRO REAIS")>
     Public Sub Extenso_WordsForEachPlace(valor As String, words As String)
